@@ -74,10 +74,10 @@ Public Class frmMain
     End Sub
 
     Private Sub mnuIOpen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuIOpen.Click
+        If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
+
         txtOriginal.Clear()
         txtCrypted.Clear()
-
-        OpenFileDialog1.ShowDialog()
 
         Try
             If System.IO.File.Exists(OpenFileDialog1.FileName) Then
@@ -89,7 +89,8 @@ Public Class frmMain
 
             txtOriginal.SelectionStart = 0
             txtOriginal.SelectionLength = 0
-        Catch
+        Catch ex As Exception
+            MessageBox.Show("Error: " & ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
