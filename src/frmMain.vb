@@ -29,24 +29,20 @@ Public Class frmMain
 
     Public Sub crypt()
         Dim i As Integer
-        Dim strNewString, strCurrent, strChar As String
-        Dim i2 As Integer
-        Dim strNewString2, strChar3, strCurrent2 As String
+        Dim strNewString, strChar As String
         Try
             If rdbEncrypt.Checked = True Then
                 For i = 1 To Len(txtOriginal.Text)
-                    strCurrent = txtOriginal.Text
-                    strChar = Mid(strCurrent, i, 1)
-                    strNewString = strNewString & (Chr(Asc(strChar) + (1)))
+                    strChar = Mid(txtOriginal.Text, i, 1)
+                    strNewString = strNewString & Chr(Asc(strChar) + 1)
                     txtCrypted.Text = strNewString
                 Next i
             Else
-                For i2 = 1 To Len(txtOriginal.Text)
-                    strCurrent2 = txtOriginal.Text
-                    strChar3 = Mid(strCurrent2, i2, 1)
-                    strNewString2 = strNewString2 & (Chr(Asc(strChar3) - (1)))
-                    txtCrypted.Text = strNewString2
-                Next i2
+                For i = 1 To Len(txtOriginal.Text)
+                    strChar = Mid(txtOriginal.Text, i, 1)
+                    strNewString = strNewString & Chr(Asc(strChar) - 1)
+                    txtCrypted.Text = strNewString
+                Next i
             End If
         Catch
             MessageBox.Show("Error: Input error", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
